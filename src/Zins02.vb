@@ -163,6 +163,27 @@ Public Class Zins02
             End If
         End If
     End Sub
+    Private Sub Eintrag4_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Eintrag4.KeyPress
+        If e.KeyChar = Convert.ToChar(13) Then
+            ' Doubling time at 6 %: ln 2 / ln 1,06 ≈ 11,9 years. MaxLength 4 fits this answer.
+            If Eintrag4.Text = "11,9" Then
+                MsgBox("Richtig")
+                Eintrag4.ReadOnly = True
+
+            Else
+                If Eintrag4.Text = "" Then
+                    MsgBox("Bitte eíne Eingabe machen!")
+                Else
+                    MsgBox("Der Eintrag ist falsch. Die richtige Lösung wird eingetragen.")
+
+                    Eintrag4.Text = "11,9"
+                    Eintrag4.ReadOnly = True
+                    Loesung3.Visible = True
+                    Loesung3.Focus()
+                End If
+            End If
+        End If
+    End Sub
     Private Sub Eintrag7_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Eintrag7.KeyPress
         If e.KeyChar = Convert.ToChar(13) Then
             ' Doubling both savings and rate multiplies the interest by 2 · 2 = 4, so 100 €
@@ -179,6 +200,8 @@ Public Class Zins02
 
                     Eintrag7.Text = "400"
                     Eintrag7.ReadOnly = True
+                    Loesung5.Visible = True
+                    Loesung5.Focus()
                     fehlerStatus = 1
                 End If
             End If
