@@ -131,14 +131,15 @@ Public Class AufgabenTests
         Dim zeilen = Seite("Zins04").Controls("Loesung4").Text.Split({vbCrLf}, StringSplitOptions.None)
         Dim format = New NumberFormatInfo With {.NumberDecimalSeparator = ",", .NumberGroupSeparator = " "}
         Assert.Equal(21, zeilen.Length)
+        Assert.Equal({"Jahr", "Zinsen", "Tilgung", "Schuld am Jahresende"}, Regex.Split(zeilen(0), " {2,}"))
         Dim schuld = 120000D
         For jahr = 1 To 20
             Dim zinsen = Math.Round(schuld * 0.05D, 2, MidpointRounding.AwayFromZero)
-            Dim spalten = {jahr, schuld, zinsen, 9629.11D - zinsen, schuld - 9629.11D + zinsen}.
+            Dim spalten = {jahr, zinsen, 9629.11D - zinsen, schuld - 9629.11D + zinsen}.
                 Select(Function(b, i) If(i = 0, b.ToString(), b.ToString("#,##0.00", format)))
             If jahr = 12 Then
                 Assert.Equal(62234.99D, schuld - 9629.11D + zinsen)
-                spalten = spalten.Take(4)
+                spalten = spalten.Take(3)
             End If
             Assert.Equal(spalten, Regex.Split(zeilen(jahr).Trim(), " {2,}"))
             schuld = schuld - 9629.11D + zinsen
