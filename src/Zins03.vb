@@ -88,7 +88,7 @@ Public Class Zins03
     End Sub
     Private Sub Aufgabe33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Aufgabe33.Click
         Text7.Text = "Ein Sparer hat vor 5 Jahren ein Anfangskapital eingezahlt, das mittlerweile bei festem Zinssatz und Zinseszins auf 2600,74 € angewachsen ist." & Chr(10) & _
-            "In weiteren 5 Jahren beträgt das Guthaben 3086,03 €." & Chr(10) & _
+            "In weiteren 5 Jahren beträgt das Guthaben 3088,52 €." & Chr(10) & _
             Chr(10) & _
             "a) Welchen Betrag hat der Sparer angelegt?    Ergebnis:            €" & Chr(10) & _
             Chr(10) & _

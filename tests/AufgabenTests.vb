@@ -87,6 +87,20 @@ Public Class AufgabenTests
     End Sub
 
     ''' <summary>
+    ''' Exercise 33 states the balances after 5 and 10 years; the capital that a learner derives from
+    ''' them, K5² / K10 in whole euros, is the answer that Eintrag9 takes.
+    ''' </summary>
+    <Fact>
+    Public Sub Aufgabe33TakesTheCapitalDerivedFromItsBalances()
+        Dim page = Seite("Zins03")
+        Klick(page, "Aufgabe33")
+        Dim guthaben = Regex.Matches(page.Controls("Text7").Text, "(\d+,\d\d) €").Cast(Of Match)().
+            Select(Function(m) Decimal.Parse(m.Groups(1).Value, New NumberFormatInfo With {.NumberDecimalSeparator = ","})).ToArray()
+        Assert.Equal(2, guthaben.Length)
+        Assert.Equal("Richtig", Eingabe(page, "Eintrag9", Math.Round(guthaben(0) * guthaben(0) / guthaben(1)).ToString()))
+    End Sub
+
+    ''' <summary>
     ''' LoesungN opens the PDF of exercise erste + N - 1. Mono 6.8 runs the address as a program
     ''' relative to the working directory, so a script at that path records the call.
     ''' </summary>
