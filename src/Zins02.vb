@@ -34,7 +34,7 @@ Public Class Zins02
         Text2.Text = "Für ihre neugeborene Tochter legen deren Eltern 5000 € zu einem Zinssatz von 6,5 % an." & vbLf &
             "Die Auszahlung erfolgt nach 18 Jahren mit Zinseszinsen." & vbLf &
             "a) Welchen Betrag bekommt das Mädchen nach 18 Jahren?    " & vbLf & vbLf &
-            (("b) Nach welcher Zeit hat sich das Kapital verdoppelt?   "))
+            "b) Nach welcher Zeit hat sich das Kapital verdoppelt?   "
 
         Aufgabe20.Enabled = False
 
@@ -49,7 +49,7 @@ Public Class Zins02
         ' 1,06 ≈ 11,9 years, the same as part a.
         Text3.Text = "Für ihr Enkelkind legen die Großeltern 1000 € zu 6 % an." & vbLf &
             "a) Nach wie viel Jahren hat sich der Betrag verdoppelt, wenn das Enkelkind keine Zinsen abhebt?   Ergebnis:            Jahre" & vbLf & vbLf &
-            (("b) Nach wie viel Jahren hätte sich ein Kapital von 10 000 € bei 6 % verdoppelt?   Ergebnis: 11,9 Jahre"))
+            "b) Nach wie viel Jahren hätte sich ein Kapital von 10 000 € bei 6 % verdoppelt?   Ergebnis: 11,9 Jahre"
 
         Aufgabe21.Enabled = False
         Eintrag4.Visible = True
@@ -61,7 +61,7 @@ Public Class Zins02
         Text4.Text = "Ein Lottogewinn von 1 000 000 € wird für 2 Jahre angelegt. Es liegen 3 Angebote vor:" & vbLf &
             "a) 1. Jahr Zinssatz 4 %, im 2. Jahr 6 %" & vbLf &
             "b) 1. Jahr 3 %, im 2. Jahr 7 %" & vbLf &
-            (("c) 1. Jahr 5 %, im 2. Jahr 5 %." & vbLf & "Wie hoch ist der maximal zu erzielende Betrag?    "))
+            "c) 1. Jahr 5 %, im 2. Jahr 5 %." & vbLf & "Wie hoch ist der maximal zu erzielende Betrag?    "
 
         Aufgabe22.Enabled = False
         Loesung4.Visible = True
@@ -73,7 +73,7 @@ Public Class Zins02
             "Wie viel Zinsen hätte es bekommen, " & vbLf &
             "a) bei doppelt so hohen Ersparnissen und doppelt so hohem Zinssatz?   Ergebnis:          €" & vbLf & vbLf &
             "b) bei doppelt so hohen Ersparnissen und halb so hohem Zinssatz?   Ergebnis: 100 €" & vbLf & vbLf &
-            ("c) für die Hälfte der Ersparnisse und halb so hohem Zinssatz?  Ergebnis: 25 €")
+            "c) für die Hälfte der Ersparnisse und halb so hohem Zinssatz?  Ergebnis: 25 €"
 
         Aufgabe23.Enabled = False
         Eintrag7.Visible = True
@@ -84,7 +84,7 @@ Public Class Zins02
     Private Sub Aufgabe24_Click(sender As Object, e As EventArgs) Handles Aufgabe24.Click
         Text6.Text = "Für ein Bauvorhaben gibt eine Bank ein Darlehen von 80 000 € zu einem Zinssatz von 4,5 %." & vbLf &
             "a) Wie hoch ist der Jahreszins ohne Tilgung?   " & vbLf & vbLf &
-            (("b) Wie viel muss der Kunde insgesamt zurückzahlen, wenn er jährlich 10% der Darlehenssumme tilgt?   "))
+            "b) Wie viel muss der Kunde insgesamt zurückzahlen, wenn er jährlich 10% der Darlehenssumme tilgt?   "
 
         Aufgabe24.Enabled = False
         Loesung6.Visible = True
@@ -104,7 +104,7 @@ Public Class Zins02
         Text8.Text = "Eine Bank bietet ein Darlehen von 10 000 € zu 7,5 % Zinsen an. " & vbLf &
             "Das Darlehen muss nach einem Jahr mit einer Bearbeitungsgebühr von 300 € " & vbLf &
             "zurückgezahlt werden. Eine andere verlangt 9,5 % ohne Bearbeitungsgebühr." & vbLf &
-            ("Wie teuer ist das günstigere Angebot?                                                                 ")
+            "Wie teuer ist das günstigere Angebot?                                                                 "
 
         Aufgabe26.Enabled = False
         Loesung8.Visible = True
@@ -112,7 +112,7 @@ Public Class Zins02
     End Sub
 
     ''' <summary>
-    ''' The previous page is shown before this form closes.
+    ''' Zins0 is shown before this form closes.
     ''' </summary>
     Private Sub Label22_Click(sender As Object, e As EventArgs) Handles Label22.Click
         Zins0.Visible = True
