@@ -3,7 +3,7 @@ Public Class Zins04
     Dim p As Process
     Public Const SWP_NOSIZE = &H1
     Public Const SWP_NOMOVE = &H2
-    Dim a As Integer
+    Dim fehlerStatus As Integer
 
     <DllImport("user32.dll", EntryPoint:="SetWindowPos", SetLastError:=True)>
     Private Shared Function SetWindowPos(hWnd As IntPtr, hWndInsertAfter As IntPtr, X As Integer, Y As Integer, cx As Integer, cy As Integer, uFlags As UInteger) As Boolean
@@ -30,7 +30,7 @@ Public Class Zins04
         Aufgabe37.Enabled = False
         Eintrag4.Visible = True
         Eintrag4.Focus()
-        a = 0
+        fehlerStatus = 0
 
     End Sub
 
@@ -42,7 +42,7 @@ Public Class Zins04
         Aufgabe38.Enabled = False
             Loesung3.Visible = True
             Loesung3.Focus()
-            a = 0
+            fehlerStatus = 0
     End Sub
 
     Private Sub Label22_Click(sender As Object, e As EventArgs) Handles Label22.Click
@@ -79,7 +79,7 @@ Public Class Zins04
                 ' The solution button for exercise 37 appears only after a wrong answer.
                 Loesung2.Visible = True
                 Loesung2.Focus()
-                a = 1
+                fehlerStatus = 1
             End If
         End If
     End Sub
